@@ -1,0 +1,51 @@
+Partial Class MDIForm
+    Inherits GeneralLib.FrmParent
+
+    Friend WithEvents PopupMenu1 As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents RibbonPageGroup11 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem44 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem45 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageCategory1 As DevExpress.XtraBars.Ribbon.RibbonPageCategory
+    Friend WithEvents RibbonPageCategory2 As DevExpress.XtraBars.Ribbon.RibbonPageCategory
+    Friend WithEvents RibbonPageGroup18 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPage8 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup17 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPage7 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents BarButtonItem70 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents RibbonControl1 As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents RouteMastBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents CustomerBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RouteAssigBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BillRegisBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents OpeningBalBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents AppIssueBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem7 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem9 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem10 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents NameTransferBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents CashCollecBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem13 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem14 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ChequeCollBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RouteEntryBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RouteCheckBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents MachineEntryBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents CheckReturnBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents CheckRedepositBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ChequeClearBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem22 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem23 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents VoucherPostBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ChequeCashBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ShortEntryBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents CashBookCheckBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ReconcilationBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents DividentPostBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem30 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem32 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ChitPayBtn As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem35 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PassBookCheckBtn As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -17,9 +17,9 @@ Public Class FrmLogin
             BranchComboBox.DisplayMember = "BRNAME"
             BranchComboBox.DataBind()
         Catch ex As Exception
-            GeneralLib.TaskDialog = New UCLib.ZalnoroDialogBox
+            GeneralLib.TaskDialog = New UCLib.StrivosDialogBox
             GeneralLib.TaskDialog.ShowDialogBox(StrPackageName,
-                                                ex.Message, 400, UCLib.ZalnoroDialogBox.CustomDialogButtons.Okay)
+                                                ex.Message, 400, UCLib.StrivosDialogBox.CustomDialogButtons.OKOnly)
         End Try
     End Sub
 
@@ -87,9 +87,9 @@ Public Class FrmLogin
             End If
 
         Catch ex As Exception
-            GeneralLib.TaskDialog = New UCLib.ZalnoroDialogBox
+            GeneralLib.TaskDialog = New UCLib.StrivosDialogBox
             GeneralLib.TaskDialog.ShowDialogBox(StrPackageName,
-                                                ex.Message, 400, UCLib.ZalnoroDialogBox.CustomDialogButtons.Okay)
+                                                ex.Message, 400, UCLib.StrivosDialogBox.CustomDialogButtons.OKOnly)
         End Try
     End Sub
 
@@ -103,9 +103,9 @@ Public Class FrmLogin
             End If
 
         Catch ex As Exception
-            GeneralLib.TaskDialog = New UCLib.ZalnoroDialogBox
+            GeneralLib.TaskDialog = New UCLib.StrivosDialogBox
             GeneralLib.TaskDialog.ShowDialogBox(StrPackageName,
-                                                ex.Message, 400, UCLib.ZalnoroDialogBox.CustomDialogButtons.Okay)
+                                                ex.Message, 400, UCLib.StrivosDialogBox.CustomDialogButtons.OKOnly)
         End Try
     End Sub
 

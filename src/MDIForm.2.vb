@@ -3,7 +3,7 @@ Partial Public Class MDIForm
 
     Private WithEvents CurrentActiveForm As GeneralLib.FrmParent
 
-    Private Sub MDIForm_Load(sender As Object, e As System.EventArgs)
+    Private Sub MDIForm_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         ' This sits outside the Try, so a failure while creating ClsFunc is not shown in the
         ' dialog.
         ClsFunc = New GeneralLib.ClsFunctions
@@ -22,8 +22,8 @@ Partial Public Class MDIForm
             Branch.Caption = " Branch Name : " & ClsFunc.GetString("BRANCHMAST", "BRNAME", " BRID='" & Replace(CStr(GeneralLib.LoginInfo.mBranchId), "'", "''") & "'")
         Catch ex As Exception
             ' Each error replaces the shared TaskDialog with a new dialog box before showing it.
-            GeneralLib.iModule.TaskDialog = New UCLib.ZalnoroDialogBox
-            GeneralLib.iModule.TaskDialog.ShowDialogBox(GeneralLib.iModule.StrPackageName, ex.Message, 400, UCLib.ZalnoroDialogBox.CustomDialogButtons.OK)
+            GeneralLib.iModule.TaskDialog = New UCLib.StrivosDialogBox
+            GeneralLib.iModule.TaskDialog.ShowDialogBox(GeneralLib.iModule.StrPackageName, ex.Message, 400, UCLib.StrivosDialogBox.CustomDialogButtons.OKOnly)
         End Try
     End Sub
 
@@ -59,8 +59,8 @@ Partial Public Class MDIForm
         Try
             GeneralLib.iModule.IClass_BRARALIA_UI.LoadRouteMaster()
         Catch ex As Exception
-            GeneralLib.iModule.TaskDialog = New UCLib.ZalnoroDialogBox
-            GeneralLib.iModule.TaskDialog.ShowDialogBox(GeneralLib.iModule.StrPackageName, ex.Message, 400, UCLib.ZalnoroDialogBox.CustomDialogButtons.OK)
+            GeneralLib.iModule.TaskDialog = New UCLib.StrivosDialogBox
+            GeneralLib.iModule.TaskDialog.ShowDialogBox(GeneralLib.iModule.StrPackageName, ex.Message, 400, UCLib.StrivosDialogBox.CustomDialogButtons.OKOnly)
         End Try
     End Sub
 
@@ -71,8 +71,8 @@ Partial Public Class MDIForm
         Try
             GeneralLib.iModule.IClass_BRARALIA_UI.LoadCustomerMaster()
         Catch ex As Exception
-            GeneralLib.iModule.TaskDialog = New UCLib.ZalnoroDialogBox
-            GeneralLib.iModule.TaskDialog.ShowDialogBox(GeneralLib.iModule.StrPackageName, ex.Message, 400, UCLib.ZalnoroDialogBox.CustomDialogButtons.OK)
+            GeneralLib.iModule.TaskDialog = New UCLib.StrivosDialogBox
+            GeneralLib.iModule.TaskDialog.ShowDialogBox(GeneralLib.iModule.StrPackageName, ex.Message, 400, UCLib.StrivosDialogBox.CustomDialogButtons.OKOnly)
         End Try
     End Sub
 
@@ -83,8 +83,8 @@ Partial Public Class MDIForm
         Try
             GeneralLib.iModule.IClass_BRARALIA_UI.LoadRouteAssignment()
         Catch ex As Exception
-            GeneralLib.iModule.TaskDialog = New UCLib.ZalnoroDialogBox
-            GeneralLib.iModule.TaskDialog.ShowDialogBox(GeneralLib.iModule.StrPackageName, ex.Message, 400, UCLib.ZalnoroDialogBox.CustomDialogButtons.OK)
+            GeneralLib.iModule.TaskDialog = New UCLib.StrivosDialogBox
+            GeneralLib.iModule.TaskDialog.ShowDialogBox(GeneralLib.iModule.StrPackageName, ex.Message, 400, UCLib.StrivosDialogBox.CustomDialogButtons.OKOnly)
         End Try
     End Sub
 
@@ -95,8 +95,8 @@ Partial Public Class MDIForm
         Try
             GeneralLib.iModule.IClass_BRARALIA_UI.LoadBillBookReg()
         Catch ex As Exception
-            GeneralLib.iModule.TaskDialog = New UCLib.ZalnoroDialogBox
-            GeneralLib.iModule.TaskDialog.ShowDialogBox(GeneralLib.iModule.StrPackageName, ex.Message, 400, UCLib.ZalnoroDialogBox.CustomDialogButtons.OK)
+            GeneralLib.iModule.TaskDialog = New UCLib.StrivosDialogBox
+            GeneralLib.iModule.TaskDialog.ShowDialogBox(GeneralLib.iModule.StrPackageName, ex.Message, 400, UCLib.StrivosDialogBox.CustomDialogButtons.OKOnly)
         End Try
     End Sub
 

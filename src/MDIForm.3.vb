@@ -323,10 +323,10 @@ Partial Public Class MDIForm
             ' reconciliation and ticket-detail queries.
             dy = objFunc.GetString("branchdetails", "CONVERT(NVARCHAR, entrydt)", "")
             dy1 = objFunc.GetString("Settings", "CONVERT(NVARCHAR, GetDate())", "")
-            ' Days from the branch entry date to the latest cash book date. For example, entry
-            ' date on the 1st and last cash book on the 9th gives 8, so the change is blocked. A
-            ' last cash book on the 8th gives 7, which is allowed.
-            Dim oo As Double = objFunc.GetNumber("Settings", "DATEDIFF(day, (SELECT TOP 1 entrydt FROM branchdetails), (SELECT MAX(cbdate) FROM CB_ENTRYTOTAL))", "brid='" & LoginInfo.mBranchId & "'")
+            ' Days from the latest cash book date to the branch entry date. For example, last
+            ' cash book on the 1st and entry date on the 9th gives 8, so the change is blocked. An
+            ' entry date on the 8th gives 7, which is allowed.
+            Dim oo As Double = objFunc.GetNumber("Settings", "DATEDIFF(day, (SELECT MAX(cbdate) FROM CB_ENTRYTOTAL), (SELECT TOP 1 entrydt FROM branchdetails))", "brid='" & LoginInfo.mBranchId & "'")
             If oo > 7 Then
                 MsgBox("Cash Book Pending in Last 7 Days, You can't change Date" & vbNewLine & "Do Cash Book then Continue")
                 Exit Sub

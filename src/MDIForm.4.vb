@@ -22,7 +22,7 @@ Partial Public Class MDIForm
             ' Each failure creates a new dialog box and stores it in the shared TaskDialog field,
             ' so that field only ever holds the most recent one. The user sees just the exception
             ' message, titled with StrPackageName, and the stack trace is not shown.
-            TaskDialog = New UCLib.ZalnoroDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.ZalnoroDialogBox.CustomDialogButtons.Ok)
+            TaskDialog = New UCLib.StrivosDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.StrivosDialogBox.CustomDialogButtons.OKOnly)
 
         End Try
 
@@ -35,7 +35,7 @@ Partial Public Class MDIForm
 
         Catch ex As Exception
 
-            TaskDialog = New UCLib.ZalnoroDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.ZalnoroDialogBox.CustomDialogButtons.Ok)
+            TaskDialog = New UCLib.StrivosDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.StrivosDialogBox.CustomDialogButtons.OKOnly)
 
         End Try
 
@@ -48,7 +48,7 @@ Partial Public Class MDIForm
 
         Catch ex As Exception
 
-            TaskDialog = New UCLib.ZalnoroDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.ZalnoroDialogBox.CustomDialogButtons.Ok)
+            TaskDialog = New UCLib.StrivosDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.StrivosDialogBox.CustomDialogButtons.OKOnly)
 
         End Try
 
@@ -61,7 +61,7 @@ Partial Public Class MDIForm
 
         Catch ex As Exception
 
-            TaskDialog = New UCLib.ZalnoroDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.ZalnoroDialogBox.CustomDialogButtons.Ok)
+            TaskDialog = New UCLib.StrivosDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.StrivosDialogBox.CustomDialogButtons.OKOnly)
 
         End Try
 
@@ -74,7 +74,7 @@ Partial Public Class MDIForm
 
         Catch ex As Exception
 
-            TaskDialog = New UCLib.ZalnoroDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.ZalnoroDialogBox.CustomDialogButtons.Ok)
+            TaskDialog = New UCLib.StrivosDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.StrivosDialogBox.CustomDialogButtons.OKOnly)
 
         End Try
 
@@ -87,7 +87,7 @@ Partial Public Class MDIForm
 
         Catch ex As Exception
 
-            TaskDialog = New UCLib.ZalnoroDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.ZalnoroDialogBox.CustomDialogButtons.Ok)
+            TaskDialog = New UCLib.StrivosDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.StrivosDialogBox.CustomDialogButtons.OKOnly)
 
         End Try
 
@@ -100,7 +100,7 @@ Partial Public Class MDIForm
 
         Catch ex As Exception
 
-            TaskDialog = New UCLib.ZalnoroDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.ZalnoroDialogBox.CustomDialogButtons.Ok)
+            TaskDialog = New UCLib.StrivosDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.StrivosDialogBox.CustomDialogButtons.OKOnly)
 
         End Try
 
@@ -113,7 +113,7 @@ Partial Public Class MDIForm
 
         Catch ex As Exception
 
-            TaskDialog = New UCLib.ZalnoroDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.ZalnoroDialogBox.CustomDialogButtons.Ok)
+            TaskDialog = New UCLib.StrivosDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.StrivosDialogBox.CustomDialogButtons.OKOnly)
 
         End Try
 
@@ -126,7 +126,7 @@ Partial Public Class MDIForm
 
         Catch ex As Exception
 
-            TaskDialog = New UCLib.ZalnoroDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.ZalnoroDialogBox.CustomDialogButtons.Ok)
+            TaskDialog = New UCLib.StrivosDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.StrivosDialogBox.CustomDialogButtons.OKOnly)
 
         End Try
 
@@ -139,7 +139,7 @@ Partial Public Class MDIForm
 
         Catch ex As Exception
 
-            TaskDialog = New UCLib.ZalnoroDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.ZalnoroDialogBox.CustomDialogButtons.Ok)
+            TaskDialog = New UCLib.StrivosDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.StrivosDialogBox.CustomDialogButtons.OKOnly)
 
         End Try
 
@@ -152,7 +152,7 @@ Partial Public Class MDIForm
 
         Catch ex As Exception
 
-            TaskDialog = New UCLib.ZalnoroDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.ZalnoroDialogBox.CustomDialogButtons.Ok)
+            TaskDialog = New UCLib.StrivosDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.StrivosDialogBox.CustomDialogButtons.OKOnly)
 
         End Try
 
@@ -165,7 +165,7 @@ Partial Public Class MDIForm
 
         Catch ex As Exception
 
-            TaskDialog = New UCLib.ZalnoroDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.ZalnoroDialogBox.CustomDialogButtons.Ok)
+            TaskDialog = New UCLib.StrivosDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.StrivosDialogBox.CustomDialogButtons.OKOnly)
 
         End Try
 
@@ -185,7 +185,7 @@ Partial Public Class MDIForm
 
         Catch ex As Exception
 
-            TaskDialog = New UCLib.ZalnoroDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.ZalnoroDialogBox.CustomDialogButtons.Ok)
+            TaskDialog = New UCLib.StrivosDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.StrivosDialogBox.CustomDialogButtons.OKOnly)
 
         End Try
 
@@ -202,7 +202,7 @@ Partial Public Class MDIForm
 
         Catch ex As Exception
 
-            TaskDialog = New UCLib.ZalnoroDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.ZalnoroDialogBox.CustomDialogButtons.Ok)
+            TaskDialog = New UCLib.StrivosDialogBox : TaskDialog.ShowDialogBox(StrPackageName, ex.Message, 400, UCLib.StrivosDialogBox.CustomDialogButtons.OKOnly)
 
         End Try
 

@@ -1,6 +1,3 @@
-Imports System.Configuration
-Imports System.Data.Common
-
 ''' <summary>
 ''' Runs SQL on the database that connection string "SeltaLor" of the program's App.config names,
 ''' through the provider that its providerName registers in DbProviderFactories.

@@ -1,6 +1,3 @@
-Imports System.Drawing
-Imports System.Windows.Forms
-
 ''' <summary>
 ''' The program's message dialog: a modal window with a title, a message and its buttons.
 ''' </summary>

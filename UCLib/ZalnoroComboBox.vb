@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 ''' <summary>
 ''' A drop-down list bound to a data source: DisplayMember is shown, SelectedValue gives the
 ''' ValueMember of the chosen row. Set DataSource, DisplayMember and ValueMember, then DataBind().

@@ -4,16 +4,6 @@
 ' RibbonStatusBar (its links shown as RibbonStatusLabel labels in a row), RibbonPage,
 ' RibbonPageGroup, RibbonPageCategory, the gallery holders and RibbonItemStyles.
 
-Imports System.Collections.ObjectModel
-Imports System.Collections.Specialized
-Imports System.ComponentModel
-Imports System.Drawing
-Imports System.Linq
-Imports System.Windows.Forms
-Imports DevExpress.Utils
-Imports DevExpress.XtraEditors
-Imports DevExpress.XtraEditors.Repository
-
 Namespace DevExpress.XtraBars.Ribbon
 
     <Flags>

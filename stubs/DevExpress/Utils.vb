@@ -3,8 +3,6 @@
 ' AppearanceOptions) and DevExpress.Utils.Svg.SvgImage. Appearances only hold their values and
 ' report changes; XtraForm is the only listener.
 
-Imports System.Drawing
-
 Namespace DevExpress.Utils
 
     Public Enum DefaultBoolean

@@ -5,14 +5,6 @@
 ' An item's Caption is shown by every ribbon button or status bar label that links to it, and a
 ' click on such a control raises the item's ItemClick event.
 
-Imports System.Collections.ObjectModel
-Imports System.ComponentModel
-Imports System.Drawing
-Imports DevExpress.Utils
-Imports DevExpress.Utils.Svg
-Imports DevExpress.XtraBars.Ribbon
-Imports DevExpress.XtraEditors.Repository
-
 Namespace DevExpress.XtraBars
 
     Public Delegate Sub ItemClickEventHandler(sender As Object, e As ItemClickEventArgs)

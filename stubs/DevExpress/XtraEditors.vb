@@ -5,13 +5,6 @@
 ' (the enums and EditorButton the designers set). Each editor is its plain Windows Forms
 ' counterpart.
 
-Imports System.ComponentModel
-Imports System.Drawing
-Imports System.Windows.Forms
-Imports DevExpress.Utils
-Imports DevExpress.XtraEditors.Controls
-Imports DevExpress.XtraEditors.Repository
-
 Namespace DevExpress.XtraEditors
 
     Public Enum FormBorderEffect

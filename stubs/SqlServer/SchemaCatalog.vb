@@ -2,10 +2,6 @@
 ' This file reads schema.sql and seed.sql (beside this assembly): the tables to create, the stored
 ' procedures to run, and the demo data loaded into a new database.
 
-Imports System.Collections.Generic
-Imports System.Data.Common
-Imports System.IO
-
 ''' <summary>A stored procedure of schema.sql: its parameters and its body as SQLite SQL.</summary>
 Friend NotInheritable Class StoredProcedure
     Public Name As String

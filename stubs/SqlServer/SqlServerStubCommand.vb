@@ -3,10 +3,6 @@
 ' body with the arguments bound to its @parameters; any other statement is rewritten from T-SQL
 ' to SQLite (see TSql.vb) and run.
 
-Imports System.Collections.Generic
-Imports System.Data
-Imports System.Data.Common
-
 Public NotInheritable Class SqlServerStubCommand
     Inherits DbCommand
 

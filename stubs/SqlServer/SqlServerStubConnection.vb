@@ -3,10 +3,6 @@
 ' from the folder of this assembly. When the file does not exist, Open creates the database from
 ' schema.sql and seed.sql (both beside this assembly).
 
-Imports System.Data
-Imports System.Data.Common
-Imports System.IO
-
 Public NotInheritable Class SqlServerStubConnection
     Inherits DbConnection
 

@@ -2,8 +2,6 @@
 ' The ADO.NET provider factory that the program's App.config registers under the invariant name
 ' "SqlServerStub". SQLite itself comes from Mono.Data.Sqlite, found through DbProviderFactories.
 
-Imports System.Data.Common
-
 Public NotInheritable Class SqlServerStubFactory
     Inherits DbProviderFactory
 

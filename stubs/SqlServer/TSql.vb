@@ -2,11 +2,6 @@
 ' This file reads T-SQL: a small tokenizer that builds a tree of parenthesised groups, and a
 ' rewriter that turns the T-SQL the program and db/schema.sql use into SQLite SQL.
 
-Imports System.Collections.Generic
-Imports System.Globalization
-Imports System.Text
-Imports System.Text.RegularExpressions
-
 Friend Enum NodeKind
     Space       ' white space or a comment
     Word        ' keyword, name or @variable

@@ -1,5 +1,3 @@
-Imports System.IO
-
 ''' <summary>Jobs 6 and 8: the reconciliation gate of the cheque screens and the day-end date change.</summary>
 Public Class DayEndTests
     Inherits ProgramTest

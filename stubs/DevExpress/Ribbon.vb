@@ -280,8 +280,7 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Public Sub New(link As BarItemLink)
             Me.Link = link
-            Text = link.Item.Caption
-            AddHandler link.Item.CaptionChanged, AddressOf OnCaptionChanged
+            LinkCaption.Follow(Me, link)
         End Sub
 
         Public ReadOnly Property Link As BarItemLink
@@ -289,16 +288,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Protected Overrides Sub OnClick(e As EventArgs)
             MyBase.OnClick(e)
             Link.Item.RaiseItemClick(Link)
-        End Sub
-
-        Private Sub OnCaptionChanged(sender As Object, e As EventArgs)
-            Text = Link.Item.Caption
-            If Parent IsNot Nothing Then Parent.PerformLayout()
-        End Sub
-
-        Protected Overrides Sub Dispose(disposing As Boolean)
-            If disposing Then RemoveHandler Link.Item.CaptionChanged, AddressOf OnCaptionChanged
-            MyBase.Dispose(disposing)
         End Sub
     End Class
 
@@ -348,8 +337,7 @@ Namespace DevExpress.XtraBars.Ribbon
             Me.Link = link
             AutoSize = True
             Margin = New Padding(3, 5, 3, 0)
-            Text = link.Item.Caption
-            AddHandler link.Item.CaptionChanged, AddressOf OnCaptionChanged
+            LinkCaption.Follow(Me, link)
         End Sub
 
         Public ReadOnly Property Link As BarItemLink
@@ -358,15 +346,20 @@ Namespace DevExpress.XtraBars.Ribbon
             MyBase.OnClick(e)
             Link.Item.RaiseItemClick(Link)
         End Sub
-
-        Private Sub OnCaptionChanged(sender As Object, e As EventArgs)
-            Text = Link.Item.Caption
-        End Sub
-
-        Protected Overrides Sub Dispose(disposing As Boolean)
-            If disposing Then RemoveHandler Link.Item.CaptionChanged, AddressOf OnCaptionChanged
-            MyBase.Dispose(disposing)
-        End Sub
     End Class
+
+    Friend Module LinkCaption
+        ''' <summary>Shows the link's item Caption as the control's Text, and again each time it is set, until the control is disposed.</summary>
+        Public Sub Follow(view As Control, link As BarItemLink)
+            Dim show As EventHandler =
+                Sub(sender, e)
+                    view.Text = link.Item.Caption
+                    If view.Parent IsNot Nothing Then view.Parent.PerformLayout()
+                End Sub
+            show(link.Item, EventArgs.Empty)
+            AddHandler link.Item.CaptionChanged, show
+            AddHandler view.Disposed, Sub() RemoveHandler link.Item.CaptionChanged, show
+        End Sub
+    End Module
 
 End Namespace

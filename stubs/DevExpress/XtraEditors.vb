@@ -16,15 +16,12 @@ Namespace DevExpress.XtraEditors
     Public Class XtraForm
         Inherits Form
 
-        Public Sub New()
-            AddHandler Appearance.Changed, AddressOf OnAppearanceChanged
-        End Sub
-
         Public ReadOnly Property Appearance As New AppearanceObject
         Public Property FormBorderEffect As FormBorderEffect
 
-        Private Sub OnAppearanceChanged(sender As Object, e As EventArgs)
+        Protected Overrides Sub OnLoad(e As EventArgs)
             If Appearance.Options.UseBackColor Then BackColor = Appearance.BackColor
+            MyBase.OnLoad(e)
         End Sub
     End Class
 

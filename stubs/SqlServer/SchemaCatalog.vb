@@ -19,7 +19,6 @@ Friend NotInheritable Class SchemaCatalog
 
     Private Shared ReadOnly Gate As New Object
     Private Shared _loaded As SchemaCatalog
-    Private Shared _loadedStamp As DateTime
 
     ''' <summary>The folder of this assembly (its original place, also when it runs shadow-copied).</summary>
     Public Shared ReadOnly Property Folder As String
@@ -35,17 +34,15 @@ Friend NotInheritable Class SchemaCatalog
         End Get
     End Property
 
-    ''' <summary>The catalog of schema.sql, read again when the file changes.</summary>
+    ''' <summary>The catalog of schema.sql, read once.</summary>
     Public Shared Function Load() As SchemaCatalog
-        Dim file As String = Path.Combine(Folder, SchemaFile)
-        If Not IO.File.Exists(file) Then
-            Throw New FileNotFoundException("The SQL Server stand-in needs " & SchemaFile & " beside its assembly.", file)
-        End If
         SyncLock Gate
-            Dim stamp As DateTime = IO.File.GetLastWriteTimeUtc(file)
-            If _loaded Is Nothing OrElse stamp <> _loadedStamp Then
+            If _loaded Is Nothing Then
+                Dim file As String = Path.Combine(Folder, SchemaFile)
+                If Not IO.File.Exists(file) Then
+                    Throw New FileNotFoundException("The SQL Server stand-in needs " & SchemaFile & " beside its assembly.", file)
+                End If
                 _loaded = Read(IO.File.ReadAllText(file))
-                _loadedStamp = stamp
             End If
             Return _loaded
         End SyncLock

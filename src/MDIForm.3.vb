@@ -360,11 +360,16 @@ Partial Public Class MDIForm
                 ' at most seven dump files, each overwritten a week later.
                 strday = objFunc.GetString("Settings", "DATENAME(dw, GETDATE())", "")
 
-                ' Shell returns immediately by default without waiting for the export to finish.
-                ' The success message below can therefore appear while the dump is still being
-                ' written. The bkup folder is resolved against the process's current working
-                ' directory.
-                Shell("cmd /c exp system/PASSWORD_PLACEHOLDER@orcl  owner=welretor file=bkup/" & strday & ".dmp log=bkup/log.txt", AppWinStyle.Hide)
+                ' The export's Oracle account (user/password@database) is the BackupUserId setting
+                ' in App.config. It is written to exp's standard input, where exp asks for it, so
+                ' it is not on a command line that other processes can read. Process.Start returns
+                ' immediately without waiting for the export to finish. The success message below
+                ' can therefore appear while the dump is still being written. The bkup folder is
+                ' resolved against the process's current working directory.
+                Using Backup As Process = Process.Start(New ProcessStartInfo("cmd", "/c exp owner=welretor file=bkup/" & strday & ".dmp log=bkup/log.txt") With {.UseShellExecute = False, .CreateNoWindow = True, .RedirectStandardInput = True})
+                    Backup.StandardInput.WriteLine(System.Configuration.ConfigurationManager.AppSettings("BackupUserId"))
+                    Backup.StandardInput.Close()
+                End Using
 
 
                 ' Re-read after the branch update, so dy and dy1 hold the values after the change.

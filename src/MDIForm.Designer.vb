@@ -1700,7 +1700,7 @@ Partial Class MDIForm
         '
         'MDIForm
         '
-        Me.AccessibleRole = System.Windows.Forms.AccessibleRole.ScrollBar
+        Me.AccessibleRole = System.Windows.Forms.AccessibleRole.Default
         Me.Appearance.BackColor = System.Drawing.SystemColors.ButtonHighlight
         Me.Appearance.Options.UseBackColor = True
         Me.Appearance.Options.UseFont = True

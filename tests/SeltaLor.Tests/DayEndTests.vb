@@ -4,6 +4,7 @@ Public Class DayEndTests
 
     Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "seltalor-dayend")
     Private ReadOnly StartFolder As String = Environment.CurrentDirectory
+    Private ReadOnly StartPath As String = Environment.GetEnvironmentVariable("PATH")
 
     Public Sub New()
         If Directory.Exists(Folder) Then Directory.Delete(Folder, True)
@@ -12,6 +13,7 @@ Public Class DayEndTests
 
     Public Overrides Sub Dispose()
         Environment.CurrentDirectory = StartFolder
+        Environment.SetEnvironmentVariable("PATH", StartPath)
         MyBase.Dispose()
     End Sub
 
@@ -46,6 +48,10 @@ Public Class DayEndTests
         Sql("INSERT INTO TOTALRECON (RDATE, BRID) VALUES ('2026-12-01', 'BR01')")
         Dim Window As MDIForm = MainWindow()
         Environment.CurrentDirectory = Folder
+        ' An exp first on PATH that notes its command line, then runs the exp stand-in.
+        File.WriteAllText(Path.Combine(Folder, "exp"), "#!/bin/sh" & vbLf & "printf '%s' ""$*"" > exp-command-line" & vbLf & "PATH=${PATH#*:}" & vbLf & "exec exp ""$@""" & vbLf)
+        Process.Start("chmod", "+x exp").WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", Folder & ":" & StartPath)
         Dim Dialogs As List(Of String) = ClickRibbon(Window, "Date Change", DialogResult.Yes)
         Assert.Equal(2, Dialogs.Count)
         Assert.Contains("Date Changed Successfully", Dialogs(1))
@@ -57,6 +63,9 @@ Public Class DayEndTests
             Waited += 1
         Loop
         Assert.True(File.Exists(Dump), Dump)
+        ' The account reaches exp on its standard input, not on the command line.
+        Assert.Contains("USER system", File.ReadAllText(Dump))
+        Assert.Equal("owner=welretor file=bkup/" & Date.Now.DayOfWeek.ToString() & ".dmp log=bkup/log.txt", File.ReadAllText(Path.Combine(Folder, "exp-command-line")))
         Assert.True(Window.IsDisposed)
         Assert.Single(OpenWindows(Of FrmLogin)())
     End Sub

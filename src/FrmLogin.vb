@@ -57,7 +57,7 @@ Public Class FrmLogin
             MDVwLoginInfo = New DataView(ClsGetData.FnGetDataBySQLString(MstrSQLQry))
             If MDVwLoginInfo.Count > 0 Then
 
-                Dim MStrentrysql As DataView
+                Dim MDVwEntryDate As DataView
                 LoginInfo.mAGId = CStr(MDVwLoginInfo(0)("AGID"))
                 LoginInfo.mUserName = CStr(MDVwLoginInfo(0)("USERNAME"))
                 LoginInfo.mBranchId = CStr(MDVwLoginInfo(0)("BRID"))
@@ -66,17 +66,17 @@ Public Class FrmLogin
                 LoginInfo.mLoginDate = DateTime.Today
                 LoginInfo.Loginbrcode = Clsfunc.GetString("branchmast", "BRSHORTNAME", "brid='" & LoginInfo.mBranchId & "'")
                 Dim entrysql As String = "BZ_GetEntryDate '" & MDVwLoginInfo(0)("BRID") & "'"
-                MStrentrysql = New DataView(ClsGetData.FnGetDataBySQLString(entrysql))
-                If MStrentrysql.Count > 0 Then
-                    LoginInfo.mEntrydt = CDate(MStrentrysql(0)("ENTRYDT"))
+                MDVwEntryDate = New DataView(ClsGetData.FnGetDataBySQLString(entrysql))
+                If MDVwEntryDate.Count > 0 Then
+                    LoginInfo.mEntrydt = CDate(MDVwEntryDate(0)("ENTRYDT"))
                     LoginInfo.CurDate = DateTime.Now
                 End If
-                Dim MstrSQLQry3 As String
-                Dim mdVwStatus3 As DataView
-                MstrSQLQry3 = "BZ_DefaultAccNo"
+                Dim MstrDefaultAccQry As String
+                Dim MDVwDefaultAcc As DataView
+                MstrDefaultAccQry = "BZ_DefaultAccNo"
 
-                mdVwStatus3 = New DataView(ClsGetData.FnGetDataBySQLString(MstrSQLQry3))
-                LoginInfo.DefaultAcc = CStr(mdVwStatus3(0)("ACCNO"))
+                MDVwDefaultAcc = New DataView(ClsGetData.FnGetDataBySQLString(MstrDefaultAccQry))
+                LoginInfo.DefaultAcc = CStr(MDVwDefaultAcc(0)("ACCNO"))
                 Me.Hide()
                 FrmMDIParent = New MDIForm
 

@@ -111,11 +111,11 @@ Partial Public Class MDIForm
             ' A new ClsFunctions instance is made on every click and replaces the one held in the
             ' field.
             ClsFunc = New GeneralLib.ClsFunctions
-            Dim aa As Double
+            Dim dblReconCount As Double
             ' The date is formatted as yyyy-MM-dd so the SQL date literal does not depend on the
             ' machine's regional settings. Any count above zero counts as reconciled.
-            aa = ClsFunc.GetNumber("TOTALRECON", "count(*)", "rdate='" & Convert.ToDateTime(LoginInfo.mEntrydt).ToString("yyyy-MM-dd") & "'")
-            If aa > 0 Then
+            dblReconCount = ClsFunc.GetNumber("TOTALRECON", "count(*)", "rdate='" & Convert.ToDateTime(LoginInfo.mEntrydt).ToString("yyyy-MM-dd") & "'")
+            If dblReconCount > 0 Then
                 MsgBox("Reconcilation Completed, You cant do collection now")
                 Exit Sub
             End If
@@ -134,9 +134,9 @@ Partial Public Class MDIForm
     Private Sub CheckRedepositBtn_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles CheckRedepositBtn.ItemClick
         Try
             ClsFunc = New GeneralLib.ClsFunctions
-            Dim aa As Double
-            aa = ClsFunc.GetNumber("TOTALRECON", "count(*)", "rdate='" & Convert.ToDateTime(LoginInfo.mEntrydt).ToString("yyyy-MM-dd") & "'")
-            If aa > 0 Then
+            Dim dblReconCount As Double
+            dblReconCount = ClsFunc.GetNumber("TOTALRECON", "count(*)", "rdate='" & Convert.ToDateTime(LoginInfo.mEntrydt).ToString("yyyy-MM-dd") & "'")
+            If dblReconCount > 0 Then
                 MsgBox("Reconcilation Completed, You cant do collection now")
                 Exit Sub
             End If
@@ -153,9 +153,9 @@ Partial Public Class MDIForm
     Private Sub ChequeClearBtn_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ChequeClearBtn.ItemClick
         Try
             ClsFunc = New GeneralLib.ClsFunctions
-            Dim aa As Double
-            aa = ClsFunc.GetNumber("TOTALRECON", "count(*)", "rdate='" & Convert.ToDateTime(LoginInfo.mEntrydt).ToString("yyyy-MM-dd") & "'")
-            If aa > 0 Then
+            Dim dblReconCount As Double
+            dblReconCount = ClsFunc.GetNumber("TOTALRECON", "count(*)", "rdate='" & Convert.ToDateTime(LoginInfo.mEntrydt).ToString("yyyy-MM-dd") & "'")
+            If dblReconCount > 0 Then
                 MsgBox("Reconcilation Completed, You cant do collection now")
                 Exit Sub
             End If
@@ -312,28 +312,28 @@ Partial Public Class MDIForm
         Dim objFunc As New ClsFunctions
         Dim frm As FrmLogin
         Dim strsql, strday As String
-        Dim dy, dy1 As String
+        Dim strEntryDate, strServerDate As String
         frm = New FrmLogin
         Try
             ' Data object used for the stored procedure calls below. objFunc is used for the
             ' single-value lookups.
             Dim objGetData As New GeneralLib.ClsGetData
-            ' dy holds the branch entry date and dy1 the database server's current date, both read
-            ' as text. dy is converted back with Convert.ToDateTime when building the
+            ' The branch entry date and the database server's current date, both read as text.
+            ' strEntryDate is converted back with Convert.ToDateTime when building the
             ' reconciliation and ticket-detail queries.
-            dy = objFunc.GetString("branchdetails", "CONVERT(NVARCHAR, entrydt)", "")
-            dy1 = objFunc.GetString("Settings", "CONVERT(NVARCHAR, GetDate())", "")
+            strEntryDate = objFunc.GetString("branchdetails", "CONVERT(NVARCHAR, entrydt)", "")
+            strServerDate = objFunc.GetString("Settings", "CONVERT(NVARCHAR, GetDate())", "")
             ' Days from the latest cash book date to the branch entry date. For example, last
             ' cash book on the 1st and entry date on the 9th gives 8, so the change is blocked. An
             ' entry date on the 8th gives 7, which is allowed.
-            Dim oo As Double = objFunc.GetNumber("Settings", "DATEDIFF(day, (SELECT MAX(cbdate) FROM CB_ENTRYTOTAL), (SELECT TOP 1 entrydt FROM branchdetails))", "brid='" & LoginInfo.mBranchId & "'")
-            If oo > 7 Then
+            Dim dblDaysSinceCashBook As Double = objFunc.GetNumber("Settings", "DATEDIFF(day, (SELECT MAX(cbdate) FROM CB_ENTRYTOTAL), (SELECT TOP 1 entrydt FROM branchdetails))", "brid='" & LoginInfo.mBranchId & "'")
+            If dblDaysSinceCashBook > 7 Then
                 MsgBox("Cash Book Pending in Last 7 Days, You can't change Date" & vbNewLine & "Do Cash Book then Continue")
                 Exit Sub
             End If
-            ' Reconciliation is checked for the branch's stored entry date (dy), not the login
-            ' date, and only for this branch. Zero rows stop the date change.
-            If objFunc.GetNumber("TOTALRECON", "COUNT(*)", "RDATE='" & Convert.ToDateTime(dy).ToString("yyyy-MM-dd") & "' and brid='" & LoginInfo.mBranchId & "'") = 0 Then
+            ' Reconciliation is checked for the branch's stored entry date (strEntryDate), not the
+            ' login date, and only for this branch. Zero rows stop the date change.
+            If objFunc.GetNumber("TOTALRECON", "COUNT(*)", "RDATE='" & Convert.ToDateTime(strEntryDate).ToString("yyyy-MM-dd") & "' and brid='" & LoginInfo.mBranchId & "'") = 0 Then
                 MsgBox("RECONCILIATION NOT YET COMPLETED")
                 Exit Sub
             End If
@@ -343,14 +343,14 @@ Partial Public Class MDIForm
             ' confirmation. Answering No leaves the date unchanged and the form open.
             If MsgBox("Are you Closed all other exes in all machine", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 ' These run in this order: cash receipts, cheque realization, reconciliation
-                ' ticket details, then branch details. dy was read before BZ_UpdateBranchDetails
-                ' runs. Moving the ticket-details call after it could pass a different date if
-                ' that procedure changes entrydt.
+                ' ticket details, then branch details. strEntryDate was read before
+                ' BZ_UpdateBranchDetails runs. Moving the ticket-details call after it could pass a
+                ' different date if that procedure changes entrydt.
                 strsql = "BZ_P_RECEIPT_CASH '" & LoginInfo.mBranchId & "'"
                 objGetData.FnUpdateAnyData(strsql)
                 strsql = "P_RECEIPT_CHQREALIZE '" & LoginInfo.mBranchId & "'"
                 objGetData.FnUpdateAnyData(strsql)
-                strsql = "BZ_UpdateRconTicketDetails '" & Convert.ToDateTime(dy).ToString("yyyy-MM-dd") & "','" & LoginInfo.mBranchId & "'"
+                strsql = "BZ_UpdateRconTicketDetails '" & Convert.ToDateTime(strEntryDate).ToString("yyyy-MM-dd") & "','" & LoginInfo.mBranchId & "'"
                 objGetData.FnUpdateAnyData(strsql)
                 strsql = "BZ_UpdateBranchDetails "
                 objGetData.FnUpdateAnyData(strsql)
@@ -372,9 +372,10 @@ Partial Public Class MDIForm
                 End Using
 
 
-                ' Re-read after the branch update, so dy and dy1 hold the values after the change.
-                dy = objFunc.GetString("branchdetails", "CONVERT(NVARCHAR, entrydt)", "")
-                dy1 = objFunc.GetString("Settings", "CONVERT(NVARCHAR, getdate())", "")
+                ' Re-read after the branch update, so strEntryDate and strServerDate hold the values
+                ' after the change.
+                strEntryDate = objFunc.GetString("branchdetails", "CONVERT(NVARCHAR, entrydt)", "")
+                strServerDate = objFunc.GetString("Settings", "CONVERT(NVARCHAR, getdate())", "")
 
 
                 MsgBox("Date Changed Successfully")

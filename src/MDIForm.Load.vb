@@ -15,11 +15,11 @@ Partial Public Class MDIForm
             ' Single quotes in the ID are doubled so that an ID containing a quote cannot end the
             ' SQL string literal early. The name comes from the AGNAME column of the USERMAST row
             ' whose AGID matches.
-            UserName.Caption = " User Name : " & ClsFunc.GetString("USERMAST", "AGNAME", " AGID='" & Replace(CStr(GeneralLib.LoginInfo.mAGId), "'", "''") & "'")
+            UserName.Caption = " User Name : " & ClsFunc.GetString("USERMAST", "AGNAME", " AGID='" & Replace(GeneralLib.LoginInfo.mAGId, "'", "''") & "'")
             EntryDate.Caption = " Entry Date : " & GeneralLib.LoginInfo.mEntrydt
             ' The branch ID gets the same quote doubling, and the name is read from BRANCHMAST by
             ' BRID.
-            Branch.Caption = " Branch Name : " & ClsFunc.GetString("BRANCHMAST", "BRNAME", " BRID='" & Replace(CStr(GeneralLib.LoginInfo.mBranchId), "'", "''") & "'")
+            Branch.Caption = " Branch Name : " & ClsFunc.GetString("BRANCHMAST", "BRNAME", " BRID='" & Replace(GeneralLib.LoginInfo.mBranchId, "'", "''") & "'")
         Catch ex As Exception
             ' Each error replaces the shared TaskDialog with a new dialog box before showing it.
             GeneralLib.iModule.TaskDialog = New UCLib.StrivosDialogBox

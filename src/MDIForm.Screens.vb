@@ -114,7 +114,7 @@ Partial Public Class MDIForm
             Dim dblReconCount As Double
             ' The date is formatted as yyyy-MM-dd so the SQL date literal does not depend on the
             ' machine's regional settings. Any count above zero counts as reconciled.
-            dblReconCount = ClsFunc.GetNumber("TOTALRECON", "count(*)", "rdate='" & Convert.ToDateTime(LoginInfo.mEntrydt).ToString("yyyy-MM-dd") & "'")
+            dblReconCount = ClsFunc.GetNumber("TOTALRECON", "count(*)", "rdate='" & LoginInfo.mEntrydt.ToString("yyyy-MM-dd") & "'")
             If dblReconCount > 0 Then
                 MsgBox("Reconcilation Completed, You cant do collection now")
                 Exit Sub
@@ -135,7 +135,7 @@ Partial Public Class MDIForm
         Try
             ClsFunc = New GeneralLib.ClsFunctions
             Dim dblReconCount As Double
-            dblReconCount = ClsFunc.GetNumber("TOTALRECON", "count(*)", "rdate='" & Convert.ToDateTime(LoginInfo.mEntrydt).ToString("yyyy-MM-dd") & "'")
+            dblReconCount = ClsFunc.GetNumber("TOTALRECON", "count(*)", "rdate='" & LoginInfo.mEntrydt.ToString("yyyy-MM-dd") & "'")
             If dblReconCount > 0 Then
                 MsgBox("Reconcilation Completed, You cant do collection now")
                 Exit Sub
@@ -154,7 +154,7 @@ Partial Public Class MDIForm
         Try
             ClsFunc = New GeneralLib.ClsFunctions
             Dim dblReconCount As Double
-            dblReconCount = ClsFunc.GetNumber("TOTALRECON", "count(*)", "rdate='" & Convert.ToDateTime(LoginInfo.mEntrydt).ToString("yyyy-MM-dd") & "'")
+            dblReconCount = ClsFunc.GetNumber("TOTALRECON", "count(*)", "rdate='" & LoginInfo.mEntrydt.ToString("yyyy-MM-dd") & "'")
             If dblReconCount > 0 Then
                 MsgBox("Reconcilation Completed, You cant do collection now")
                 Exit Sub

@@ -1,4 +1,4 @@
-''' <summary>Jobs 6 and 8: the reconciliation gate of the cheque screens and the day-end date change.</summary>
+''' <summary>The reconciliation gate of the cheque screens and the day-end date change.</summary>
 Public Class DayEndTests
     Inherits ProgramTest
 

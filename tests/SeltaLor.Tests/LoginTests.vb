@@ -1,4 +1,4 @@
-''' <summary>Jobs 1-3: the login window, its branch list, logging in and cancelling.</summary>
+''' <summary>The login window, its branch list, logging in and cancelling.</summary>
 Public Class LoginTests
     Inherits ProgramTest
 

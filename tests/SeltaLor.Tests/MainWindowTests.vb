@@ -1,4 +1,4 @@
-''' <summary>Jobs 4, 5, 7 and 9: the main window, its ribbon screens, its errors and Exit.</summary>
+''' <summary>The main window, its ribbon screens, its errors and Exit.</summary>
 Public Class MainWindowTests
     Inherits ProgramTest
 
